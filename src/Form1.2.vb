@@ -154,17 +154,17 @@ Partial Public Class Form1
                     p_score_save = p_score
                     p_score = 0
                     stage_clear = False
+                    If fail_count = 3 Then
+                        p_fail_reason = "３問不正解！"
+                    Else
+                        p_fail_reason = "３問以上不正解！"
+                    End If
                     If My.Settings.no_score = "1" And p_auto_option = True Then
                         set_high_score()
                     Else
                         set_high_score()
                     End If
 
-                    If fail_count = 3 Then
-                        p_fail_reason = "３問不正解！"
-                    Else
-                        p_fail_reason = "３問以上不正解！"
-                    End If
                     p_fail_flg = True
                     pForm = New FailForm
                     pForm.ShowDialog()
@@ -451,12 +451,12 @@ Partial Public Class Form1
             p_score_save = p_score
             p_score = 0
             stage_clear = False
+            p_fail_reason = "制限時間オーバー！"
             If My.Settings.no_score = "1" And p_auto_option = True Then
                 set_high_score()
             Else
                 set_high_score()
             End If
-            p_fail_reason = "制限時間オーバー！"
             ' Button14 is enabled by fail() after a miss, so p_fail_flg reports whether a miss
             ' happened before the time ran out.
             If Button14.Enabled = True Then

@@ -5,11 +5,11 @@ Imports System
 Partial Public Class Form1
    Inherits System.Windows.Forms.Form
 
-   Private file_name() As String
-   Private pinyin(,) As String
-   Private group() As Integer
-   Private type() As Integer
-   Private index(,) As Integer
+   Private file_name(580) As String
+   Private pinyin(580, 13) As String
+   Private group(580) As Integer
+   Private type(580) As Integer
+   Private index(166, 4) As Integer
    Private anther_pinyin_count() As Integer
    Private pinyin_terget As Integer
    Private play_file As String
@@ -20,6 +20,38 @@ Partial Public Class Form1
    Private start_over_flg As Integer
    Private no_time_limit As Integer
    Private text_work As String
+   Private button1_file As String
+   Private button2_file As String
+   Private button3_file As String
+   Private button4_file As String
+   Private button1_pinyin As String
+   Private button2_pinyin As String
+   Private button3_pinyin As String
+   Private button4_pinyin As String
+   Private button1_pinyin_count As Integer
+   Private button2_pinyin_count As Integer
+   Private button3_pinyin_count As Integer
+   Private button4_pinyin_count As Integer
+   Private button1_pinyin_rand As Integer
+   Private button2_pinyin_rand As Integer
+   Private button3_pinyin_rand As Integer
+   Private button4_pinyin_rand As Integer
+   Private play_group As Integer
+   Private play_pinyin As String
+   Private q_num As Integer
+   Private random_max As Integer
+   Private first_button As Integer
+   Private second_button As Integer
+   Private third_button As Integer
+   Private fourth_button As Integer
+   Private check_time_val As Integer
+   Private rand_no As New Random()
+   Private stage_clear As Boolean
+   Private voice_flip_flg As Integer
+   Private w_hour As Long
+   Private w_min As Integer
+   Private w_sec As Integer
+   Private w_memo As String
 
 #Region " Windows フォーム デザイナで生成されたコード "
 

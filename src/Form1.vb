@@ -216,6 +216,60 @@ Partial Public Class Form1
         set_button_text()
     End Sub
 
+    Sub set_button_text()
+        '選択ボタンの設定（同じグループの音声）
+        Dim button_index As Integer
+        button_index = index(play_group, first_button)
+        button1_file = file_name(button_index)
+        button1_pinyin = pinyin(button_index, 0)
+        button1_pinyin_count = anther_pinyin_count(button_index)
+        button1_pinyin_rand = 0
+        If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button1_file Then
+            button1_pinyin = "*" & button1_pinyin
+        End If
+        Button1.Text = button1_pinyin
+        button_index = index(play_group, second_button)
+        button2_file = file_name(button_index)
+        button2_pinyin = pinyin(button_index, 0)
+        button2_pinyin_count = anther_pinyin_count(button_index)
+        button2_pinyin_rand = 0
+        If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button2_file Then
+            button2_pinyin = "*" & button2_pinyin
+        End If
+        Button2.Text = button2_pinyin
+        button_index = index(play_group, third_button)
+        button3_file = file_name(button_index)
+        button3_pinyin = pinyin(button_index, 0)
+        button3_pinyin_count = anther_pinyin_count(button_index)
+        button3_pinyin_rand = 0
+        If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button3_file Then
+            button3_pinyin = "*" & button3_pinyin
+        End If
+        Button3.Text = button3_pinyin
+        ' A group of three has no fourth choice.
+        If play_type = 4 Then
+            button_index = index(play_group, fourth_button)
+            button4_file = file_name(button_index)
+            button4_pinyin = pinyin(button_index, 0)
+            button4_pinyin_count = anther_pinyin_count(button_index)
+            button4_pinyin_rand = 0
+            If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button4_file Then
+                button4_pinyin = "*" & button4_pinyin
+            End If
+            Button5.Text = button4_pinyin
+            Button5.Enabled = True
+            Button10.Enabled = True
+        Else
+            button4_file = ""
+            button4_pinyin = ""
+            button4_pinyin_count = 0
+            button4_pinyin_rand = 0
+            Button5.Text = ""
+            Button5.Enabled = False
+            Button10.Enabled = False
+        End If
+    End Sub
+
     Public Sub success()
         '正解
 
@@ -367,6 +421,186 @@ Partial Public Class Form1
             GoNextStage()
         End If
         Button11.Focus()
+    End Sub
+
+    Sub calculate_score()
+        'スコアの計算（ミスなしのクリアで目標スコアの初期値）
+        p_score = (count - fail_count) * q_num \ 10
+        If p_score < 0 Then
+            p_score = 0
+        End If
+    End Sub
+
+    Sub set_high_score()
+        '直近スコア，自己ベストの保存（ステージ番号は Timer1_Tick と同じ）
+        Select Case p_stage
+            Case "41"
+                My.Settings.st1_prev_score = p_score
+                My.Settings.st1_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs1 Then
+                    My.Settings.hs1 = p_score
+                    My.Settings.hs1_dt = DateTime.Now.Date
+                End If
+            Case "P1"
+                My.Settings.st2_prev_score = p_score
+                My.Settings.st2_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs2 Then
+                    My.Settings.hs2 = p_score
+                    My.Settings.hs2_dt = DateTime.Now.Date
+                End If
+            Case "42"
+                My.Settings.st3_prev_score = p_score
+                My.Settings.st3_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs3 Then
+                    My.Settings.hs3 = p_score
+                    My.Settings.hs3_dt = DateTime.Now.Date
+                End If
+            Case "P2"
+                My.Settings.st4_prev_score = p_score
+                My.Settings.st4_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs4 Then
+                    My.Settings.hs4 = p_score
+                    My.Settings.hs4_dt = DateTime.Now.Date
+                End If
+            Case "43"
+                My.Settings.st5_prev_score = p_score
+                My.Settings.st5_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs5 Then
+                    My.Settings.hs5 = p_score
+                    My.Settings.hs5_dt = DateTime.Now.Date
+                End If
+            Case "P3"
+                My.Settings.st6_prev_score = p_score
+                My.Settings.st6_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs6 Then
+                    My.Settings.hs6 = p_score
+                    My.Settings.hs6_dt = DateTime.Now.Date
+                End If
+            Case "44"
+                My.Settings.st7_prev_score = p_score
+                My.Settings.st7_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs7 Then
+                    My.Settings.hs7 = p_score
+                    My.Settings.hs7_dt = DateTime.Now.Date
+                End If
+            Case "P4"
+                My.Settings.st8_prev_score = p_score
+                My.Settings.st8_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs8 Then
+                    My.Settings.hs8 = p_score
+                    My.Settings.hs8_dt = DateTime.Now.Date
+                End If
+            Case "K1"
+                My.Settings.st9_prev_score = p_score
+                My.Settings.st9_prev_dt = DateTime.Now.Date
+                If p_score > My.Settings.hs9 Then
+                    My.Settings.hs9 = p_score
+                    My.Settings.hs9_dt = DateTime.Now.Date
+                End If
+        End Select
+        'スコアのログ
+        If My.Settings.score_log = "1" Then
+            If stage_clear Or My.Settings.score_all_log = "1" Then
+                w_memo = vbCrLf & DateTime.Now() & " " & Label5.Text & " スコア：" & p_score & " "
+                If stage_clear Then
+                    w_memo = w_memo & "クリア"
+                Else
+                    w_memo = w_memo & p_fail_reason
+                End If
+                w_memo = w_memo & vbCrLf
+                My.Settings.memo = w_memo & My.Settings.memo
+            End If
+        End If
+    End Sub
+
+    Sub set_review_terget()
+        '復習問題の設定（33 問まで）
+        If fail_count <= 33 Then
+            p_review_file_name(fail_count, 0) = play_file
+            p_review_file_name(fail_count, 1) = p_review_pinyin
+        End If
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        '前問
+        Dim frm As New Review_Form()
+        p_where_from = "prev"
+        p_prev_opened = 1
+        p_msg_opened = 1
+        frm.ShowDialog()
+        p_msg_opened = 0
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        '復習
+        Dim frm As New Review_Form()
+        p_where_from = "review"
+        p_msg_opened = 1
+        frm.ShowDialog()
+        p_msg_opened = 0
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked Then
+            p_op_double_speed = "1"
+        Else
+            p_op_double_speed = "0"
+        End If
+    End Sub
+
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        If CheckBox3.Checked Then
+            p_op_answer = "1"
+        Else
+            p_op_answer = "0"
+        End If
+        If CheckBox3.Checked Or CheckBox5.Checked Then
+            p_auto_option = True
+        Else
+            p_auto_option = False
+        End If
+    End Sub
+
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        If CheckBox4.Checked Then
+            p_op_no_check = "1"
+        Else
+            p_op_no_check = "0"
+        End If
+    End Sub
+
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
+        If CheckBox5.Checked Then
+            p_op_auto_answer = "1"
+        Else
+            p_op_auto_answer = "0"
+        End If
+        If CheckBox3.Checked Or CheckBox5.Checked Then
+            p_auto_option = True
+        Else
+            p_auto_option = False
+        End If
+    End Sub
+
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
+        'A-B リピートは女性の音声から
+        voice_flip_flg = 0
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        '自動回答（正解をクリックする）
+        If CheckBox5.Checked And start_over_flg = 0 And p_stop_flg = 0 And p_msg_opened = 0 Then
+            Select Case play_file
+                Case button1_file
+                    Button1.PerformClick()
+                Case button2_file
+                    Button2.PerformClick()
+                Case button3_file
+                    Button3.PerformClick()
+                Case button4_file
+                    Button5.PerformClick()
+            End Select
+        End If
     End Sub
 
 End Class

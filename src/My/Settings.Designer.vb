@@ -739,9 +739,9 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("2015/01/01")>  _
-        Public Property today() As String
+        Public Property today() As Date
             Get
-                Return CType(Me("today"),String)
+                Return CType(Me("today"),Date)
             End Get
             Set
                 Me("today") = value

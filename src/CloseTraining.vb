@@ -1,0 +1,3 @@
+Public Class CloseTraining
+
+End Class

@@ -1,0 +1,3 @@
+Public Class NextStage
+
+End Class

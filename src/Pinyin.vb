@@ -1,0 +1,3 @@
+Public Class Pinyin
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Pitch
+
+End Class
