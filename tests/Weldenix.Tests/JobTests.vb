@@ -15,6 +15,7 @@ Public Class JobTests
                    Assert.True(main_form.Visible)
                    Assert.Equal("Weldenix", main_form.Text)
                    Assert.Contains(main_form.MdiChildren, Function(c) TypeOf c Is Weldenix.Select_Form)
+                   Assert.True(Ui.SplashSeen)
                    Assert.False(Application.OpenForms.OfType(Of Weldenix.SPL_Form)().Any())
                    Assert.Equal(150, Weldenix.p_op_check_time)
                End Sub)
@@ -218,9 +219,17 @@ Public Class JobTests
                    again.CheckBox5.Checked = True
                    Assert.True(Weldenix.p_auto_option)
                    again.Button11.PerformClick()
-                   Assert.True(Ui.WaitFor(Function() again.Label6.Text.Trim() = "3", 3000))
-                   Assert.Equal("○", again.Label9.Text)
-                   Assert.Equal("0", again.Label12.Text)
+                   ' Until the right choice has stood on each of the four buttons.
+                   Dim answered As New HashSet(Of Integer)
+                   Do While answered.Count < 4
+                       Dim right = Array.IndexOf(Ui.Choices(again), Ui.RightChoice(again))
+                       Dim before = again.Label6.Text
+                       Assert.True(Ui.WaitFor(Function() again.Label6.Text <> before, 2000))
+                       Assert.Equal("○", again.Label9.Text)
+                       Assert.Equal("0", again.Label12.Text)
+                       answered.Add(right)
+                       If again.Label6.Text.Trim() = "9" Then again.Button11.PerformClick()
+                   Loop
                End Sub)
     End Sub
 

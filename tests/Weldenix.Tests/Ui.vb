@@ -13,6 +13,7 @@ Module Ui
     Private handled As New List(Of Form)
     ''' <summary>Each window seen: its class, its title, then the texts it shows.</summary>
     Public Seen As New List(Of String)
+    Public SplashSeen As Boolean
     ''' <summary>What a test does with a window of that class; without one, it is closed.</summary>
     Public Answers As New Dictionary(Of String, Action(Of Form))
 
@@ -80,8 +81,11 @@ Module Ui
             If name = "MDIParent1" Or name = "Select_Form" Or name = "Form1" Then Continue For
             handled.Add(f)
             Seen.Add(name & ": " & f.Text & " | " & texts(f))
-            ' The splash closes itself.
-            If name = "SPL_Form" Then Continue For
+            ' The splash closes itself; it shows once, as the program starts.
+            If name = "SPL_Form" Then
+                SplashSeen = True
+                Continue For
+            End If
             If Answers.ContainsKey(name) Then
                 ' Later, so that a window the answer opens is answered too.
                 Dim answer = Answers(name)
