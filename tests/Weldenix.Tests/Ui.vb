@@ -21,14 +21,14 @@ Module Ui
         If host Is Nothing Then
             Dim started As New ManualResetEvent(False)
             ui_thread = New Thread(Sub()
-                                            host = New Form()
-                                            Dim handle = host.Handle
-                                            closer = New System.Windows.Forms.Timer()
-                                            closer.Interval = 50
-                                            closer.Start()
-                                            started.Set()
-                                            Application.Run()
-                                        End Sub)
+                                   host = New Form()
+                                   Dim handle = host.Handle
+                                   closer = New System.Windows.Forms.Timer()
+                                   closer.Interval = 50
+                                   closer.Start()
+                                   started.Set()
+                                   Application.Run()
+                               End Sub)
             ui_thread.SetApartmentState(ApartmentState.STA)
             ui_thread.IsBackground = True
             ui_thread.Start()
