@@ -4,7 +4,7 @@ Public Class ClearDialog
         Label2.Text = "今回のスコア：" & p_score_save
         Label3.Text = "自己ベスト：" & p_prev_score
         Label4.Text = "目標スコア：" & p_target_score
-        If p_score_save > p_prev_score Then
+        If p_score > p_prev_score Then
             Label5.Visible = True
         Else
             Label5.Visible = False
