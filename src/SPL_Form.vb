@@ -19,10 +19,10 @@ Public Class SPL_Form
         If count_num <= 100 Then
             ProgressBar2.Value = count_num
         End If
-        ' ProgressBar1 first moves at tick 51, jumping straight to half.
+        ' ProgressBar1 first moves at tick 51 and fills twice as fast, full at tick 100.
         If count_num > 50 And count_num <= 100 Then
             count_num2X = count_num2X + 2
-            ProgressBar1.Value = count_num
+            ProgressBar1.Value = count_num2X
         End If
         ' 150 ticks of 10 ms keep the screen up at least 1.5 seconds.
         If count_num >= 150 Then

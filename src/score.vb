@@ -361,6 +361,7 @@ Public Class score
         p_where_from = "target"
 
         OtherForm.ShowDialog()
+        OtherForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -615,6 +616,7 @@ Public Class score
         p_where_from = "MGT"
 
         OtherForm11.ShowDialog()
+        OtherForm11.Dispose()
     End Sub
 
 End Class
