@@ -115,18 +115,18 @@ Partial Public Class Form1
                     Label12.Text = fail_count
                     RadioButton1.Checked = True
                     '復習問題の設定
-                    set_review_terget()
+                    set_review_target()
 
                 Case 1
                     fail_count = 2
                     Label12.Text = fail_count
                     RadioButton1.Checked = True
                     RadioButton2.Checked = True
-                    set_review_terget()
+                    set_review_target()
                 Case Else
                     fail_count = fail_count + 1
                     Label12.Text = fail_count
-                    set_review_terget()
+                    set_review_target()
 
                     '失敗３回でスタートへ戻る
                     calculate_score()
@@ -188,7 +188,7 @@ Partial Public Class Form1
         End Select
         fail_count = fail_count + 1
         '復習問題の設定
-        Call set_review_terget()
+        Call set_review_target()
         Label12.Text = fail_count
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -10,8 +10,8 @@ Partial Public Class Form1
    Private group(580) As Integer
    Private type(580) As Integer
    Private index(166, 4) As Integer
-   Private anther_pinyin_count() As Integer
-   Private pinyin_terget As Integer
+   Private another_pinyin_count() As Integer
+   Private pinyin_target As Integer
    Private play_file As String
    Private play_type As Integer
    Private count As Integer
@@ -128,7 +128,7 @@ Partial Public Class Form1
       ' Buttons 12 and 14 start every round disabled.
       Button12.Enabled = False
       Button14.Enabled = False
-      pinyin_terget = 0
+      pinyin_target = 0
       ' A fresh 34 by 5 array (indices 0 to 33 and 0 to 4) replaces the previous review list each
       ' round.
       p_review_file_name = New String(33, 4) {}
@@ -277,7 +277,7 @@ Partial Public Class Form1
 
       ' ReDim without Preserve replaces the array with 581 zeroed counters (indices 0 to 580); the
       ' other tables are not resized here and must already reach entry 28 and index(7, 4).
-      ReDim anther_pinyin_count(580)
+      ReDim another_pinyin_count(580)
 
       ' Entries start at 1, and file_name, pinyin, group and type share that number; the digit in
       ' each file name is the tone, matching the mark on the pinyin.

@@ -13,7 +13,7 @@ Partial Public Class Form1
         ' ReDim without Preserve drops the old contents, so switching sets always starts this
         ' array from zeros. The other arrays are not cleared. Entries and index cells that a set
         ' does not write keep the values of the set filled before.
-        ReDim anther_pinyin_count(580)
+        ReDim another_pinyin_count(580)
         '-------音---------
         '-a a ai an ao ang-
         '-e ei en eng er  -
@@ -405,7 +405,7 @@ Partial Public Class Form1
     ''' </summary>
     Sub set_sound_P12()
         'https://dict.revised.moe.edu.tw/cbdic/sounds/p12.htm
-        ReDim anther_pinyin_count(580)
+        ReDim another_pinyin_count(580)
 
         ' File names carry no tone digit, and the index column is only the position inside the
         ' group. Entries 34 to 140 are not written, so after the four-tone set they still hold its

@@ -4,7 +4,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Fills the parallel tables for 391 recordings, numbered 1 to 391, and 108 practice groups.
     ''' Element 0 of file_name, group and type is never written here. Every write is a plain
-    ''' assignment, so a second call rewrites the same values. The exception is anther_pinyin_count,
+    ''' assignment, so a second call rewrites the same values. The exception is another_pinyin_count,
     ''' which is reallocated on each call. file_name, group, type and the first dimension of pinyin
     ''' must already accept index 391, and index must accept (108, 4). Otherwise an
     ''' IndexOutOfRangeException stops the routine partway, and the entries written before the
@@ -16,7 +16,7 @@ Partial Public Class Form1
         ' elements numbered 0 to 580. Any earlier contents are dropped and every element starts at
         ' its type's default value. Nothing below writes to this array, so it leaves this routine
         ' in that state.
-        ReDim anther_pinyin_count(580)
+        ReDim another_pinyin_count(580)
 
         ' A file name is a bare name with the .wav extension and no folder. It is the first
         ' spelling of the pinyin text in lower case, without any part in parentheses, and with ü

@@ -207,11 +207,11 @@ Partial Public Class Form1
         Randomize()
         ' Rnd() is in [0, 1), so this gives 1 through random_max. For example, with random_max =
         ' 50 the result is 1 to 50, and index 0 is never drawn.
-        pinyin_terget = Int(random_max * Rnd() + 1)
-        play_file = file_name(pinyin_terget)
-        play_pinyin = pinyin(pinyin_terget, 0)
-        play_group = group(pinyin_terget)
-        play_type = type(pinyin_terget)
+        pinyin_target = Int(random_max * Rnd() + 1)
+        play_file = file_name(pinyin_target)
+        play_pinyin = pinyin(pinyin_target, 0)
+        play_group = group(pinyin_target)
+        play_type = type(pinyin_target)
         '選択ボタンにメモリーされた文字（連続する文字と重ならない）を設定
         set_button_text()
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class Form1
         button_index = index(play_group, first_button)
         button1_file = file_name(button_index)
         button1_pinyin = pinyin(button_index, 0)
-        button1_pinyin_count = anther_pinyin_count(button_index)
+        button1_pinyin_count = another_pinyin_count(button_index)
         button1_pinyin_rand = 0
         If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button1_file Then
             button1_pinyin = "*" & button1_pinyin
@@ -231,7 +231,7 @@ Partial Public Class Form1
         button_index = index(play_group, second_button)
         button2_file = file_name(button_index)
         button2_pinyin = pinyin(button_index, 0)
-        button2_pinyin_count = anther_pinyin_count(button_index)
+        button2_pinyin_count = another_pinyin_count(button_index)
         button2_pinyin_rand = 0
         If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button2_file Then
             button2_pinyin = "*" & button2_pinyin
@@ -240,7 +240,7 @@ Partial Public Class Form1
         button_index = index(play_group, third_button)
         button3_file = file_name(button_index)
         button3_pinyin = pinyin(button_index, 0)
-        button3_pinyin_count = anther_pinyin_count(button_index)
+        button3_pinyin_count = another_pinyin_count(button_index)
         button3_pinyin_rand = 0
         If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button3_file Then
             button3_pinyin = "*" & button3_pinyin
@@ -251,7 +251,7 @@ Partial Public Class Form1
             button_index = index(play_group, fourth_button)
             button4_file = file_name(button_index)
             button4_pinyin = pinyin(button_index, 0)
-            button4_pinyin_count = anther_pinyin_count(button_index)
+            button4_pinyin_count = another_pinyin_count(button_index)
             button4_pinyin_rand = 0
             If (CheckBox3.Checked = True Or CheckBox5.Checked = True) And play_file = button4_file Then
                 button4_pinyin = "*" & button4_pinyin
@@ -513,7 +513,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Sub set_review_terget()
+    Sub set_review_target()
         '復習問題の設定（33 問まで）
         If fail_count <= 33 Then
             p_review_file_name(fail_count, 0) = play_file
