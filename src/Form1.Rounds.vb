@@ -53,8 +53,6 @@ Partial Public Class Form1
    Private w_sec As Integer
    Private w_memo As String
 
-#Region " Windows フォーム デザイナで生成されたコード "
-
    ''' <summary>
    ''' Resets counters, timer, progress, pause state and button states for a new round.
    ''' </summary>
@@ -434,6 +432,5 @@ Partial Public Class Form1
    End Sub
 
 
-#End Region
 
 End Class

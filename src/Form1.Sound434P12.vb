@@ -1,7 +1,5 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-#Region "數據"
-#End Region
 #Region "set_sound"
     ''' <summary>
     ''' Fills 35 groups of four, one entry per tone, 140 entries in all. Entry n = (group - 1) * 4 +
@@ -395,7 +393,7 @@ Partial Public Class Form1
         index(35, 3) = 139
         index(35, 4) = 140
 
-    End Sub 'ok
+    End Sub
 
     ''' <summary>
     ''' Toneless set of 33 entries in 9 groups. The first six groups hold four finals and the last
@@ -475,7 +473,7 @@ Partial Public Class Form1
 
         index(9, 1) = 31 : index(9, 2) = 32 : index(9, 3) = 33
 
-    End Sub 'ok
+    End Sub
 
 #End Region
 
