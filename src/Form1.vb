@@ -398,9 +398,7 @@ Partial Public Class Form1
             Dim CloseTraining_F As CloseTraining
             CloseTraining_F = New CloseTraining
             CloseTraining_F.ShowDialog()
-            Dim close_result As DialogResult
-            close_result = CloseTraining_F.DialogResult
-            If close_result = DialogResult.OK Then
+            If CloseTraining_F.DialogResult = DialogResult.OK Then
                 p_stop_flg = 0
                 Me.Close()
             Else
@@ -415,9 +413,7 @@ Partial Public Class Form1
         Dim NextStage_F As NextStage
         NextStage_F = New NextStage
         NextStage_F.ShowDialog()
-        Dim dlg_result As DialogResult
-        dlg_result = NextStage_F.DialogResult
-        If dlg_result = DialogResult.OK Then
+        If NextStage_F.DialogResult = DialogResult.OK Then
             GoNextStage()
         End If
         Button11.Focus()
