@@ -159,11 +159,7 @@ Partial Public Class Form1
                     Else
                         p_fail_reason = "３問以上不正解！"
                     End If
-                    If My.Settings.no_score = "1" And p_auto_option = True Then
-                        set_high_score()
-                    Else
-                        set_high_score()
-                    End If
+                    set_high_score()
 
                     p_fail_flg = True
                     pForm = New FailForm
@@ -452,11 +448,7 @@ Partial Public Class Form1
             p_score = 0
             stage_clear = False
             p_fail_reason = "制限時間オーバー！"
-            If My.Settings.no_score = "1" And p_auto_option = True Then
-                set_high_score()
-            Else
-                set_high_score()
-            End If
+            set_high_score()
             ' Button14 is enabled by fail() after a miss, so p_fail_flg reports whether a miss
             ' happened before the time ran out.
             If Button14.Enabled = True Then
