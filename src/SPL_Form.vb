@@ -1,7 +1,6 @@
 Public Class SPL_Form
     Dim count_num As Integer
     Dim count_num2X As Integer
-    Dim aliasName As String = "MediaFile"
     Private Sub SPL_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If My.Settings.nosound = "1" Then
         Else
