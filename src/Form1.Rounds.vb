@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports System
-
 Partial Public Class Form1
    Inherits System.Windows.Forms.Form
 
@@ -66,7 +64,7 @@ Partial Public Class Form1
 
       '語数を初期化
       count = 0
-      text_work = CStr(count)
+      text_work = count
       ' Right-aligned to six characters, so 0 shows as five spaces and "0"; longer numbers are not
       ' cut.
       Label6.Text = text_work.PadLeft(6)
@@ -80,7 +78,7 @@ Partial Public Class Form1
 
       '点数を初期化
       fail_count = 0
-      Label12.Text = CStr(fail_count)
+      Label12.Text = fail_count
 
       '制限時間無しをチェック
       If CheckBox2.Checked Then
